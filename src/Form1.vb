@@ -465,7 +465,7 @@ Public Class Form1
         myPane.YAxis.Title.Text = "y-Achse"
 
         ' Polynombereich setzen
-        myPane.AddCurve("Wertepaare (x,y)", Xv, Yv, Color.White, SymbolType.Circle).Symbol.Fill = New Fill(Color.Black)
+        myPane.AddCurve("Wertepaare (x,y)", Xv.Skip(1).ToArray, Yv.Skip(1).ToArray, Color.White, SymbolType.Circle).Symbol.Fill = New Fill(Color.Black)
 
         ' background and fill info
         myPane.Chart.Fill = New Fill(Color.White, Color.LightGoldenrodYellow, 45.0F)
