@@ -49,6 +49,14 @@ Friend Module Hilfen
         Return f
     End Function
 
+    ' Form1 mit den Wertepaaren der Parabel y = x^2 + 1, berechnet und auf der Registerseite Werte
+    Friend Function WerteFormular() As Form1
+        Dim f As Form1 = NeuesFormular(1, 2, 2, 5, 3, 10, 4, 17)
+        f.btnBerechnen.PerformClick()
+        f.TabControl1.SelectedIndex = 2
+        Return f
+    End Function
+
     ' Antwort für eine Meldung: schließt sie mit dem gegebenen Ergebnis
     Friend Function Knopf(ByVal ergebnis As DialogResult) As Action(Of Form)
         Return Sub(f) f.DialogResult = ergebnis

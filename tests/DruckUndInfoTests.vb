@@ -5,9 +5,7 @@ Public Class DruckUndInfoTests
 
     Private Shared Sub WerteDrucken(ByVal knopf As Func(Of frmPrintStart, Button))
         System.IO.File.Delete(Auftrag)
-        Using f As Form1 = NeuesFormular(1, 2, 2, 5, 3, 10, 4, 17)
-            f.btnBerechnen.PerformClick()
-            f.TabControl1.SelectedIndex = 2
+        Using f As Form1 = WerteFormular()
             Using New Antwort(Sub(dlg) knopf(CType(dlg, frmPrintStart)).PerformClick())
                 f.btnPrint.PerformClick()
             End Using

@@ -36,9 +36,7 @@ Public Class RegisterTests
 
     <Fact>
     Public Sub Werte_ListetFvonXImAchsenbereich()
-        Using f As Form1 = NeuesFormular(1, 2, 2, 5, 3, 10, 4, 17)
-            f.btnBerechnen.PerformClick()
-            f.TabControl1.SelectedIndex = 2
+        Using f As Form1 = WerteFormular()
             Dim von As Double = f.nviVon.NumValue
             Assert.Equal((f.nviMax.NumValue - von) / 0.5 + 1, f.lstWerte.Items.Count)
             For i As Integer = 0 To f.lstWerte.Items.Count - 1
@@ -51,9 +49,7 @@ Public Class RegisterTests
 
     <Fact>
     Public Sub Werte_FalscheGrenzenOderSchrittweite_MeldetOhneZeilen()
-        Using f As Form1 = NeuesFormular(1, 2, 2, 5, 3, 10, 4, 17)
-            f.btnBerechnen.PerformClick()
-            f.TabControl1.SelectedIndex = 2
+        Using f As Form1 = WerteFormular()
             For Each fehler As Action In {Sub() f.nviSchrittweite.NumValue = 0, Sub() f.nviVon.NumValue = f.nviMax.NumValue}
                 fehler()
                 Using antwort As New Antwort(Knopf(DialogResult.OK))
