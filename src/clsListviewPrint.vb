@@ -80,8 +80,14 @@ Public Class clsListviewPrint
 
     Private Sub DruckSeite(ByVal sender As Object, ByVal e As PrintPageEventArgs)
         Dim g As Graphics = e.Graphics
+        ' Monos Druckergrafik setzt Text in Punkten, Linien in der Seiteneinheit (in Rechtecken gar keinen Text):
+        ' auf dem Drucker in Punkten zeichnen, auf 1/100 Zoll skaliert wie in der Vorschau (Mono behält die Grafik über die Seiten)
+        If Not m_Preview Then
+            g.PageUnit = GraphicsUnit.Point
+            g.Transform = New Drawing2D.Matrix(0.72F, 0, 0, 0.72F, 0, 0)
+        End If
         Dim rand As Rectangle = e.MarginBounds
-        Dim hoehe As Single = m_Font.GetHeight(g)
+        Dim hoehe As Single = m_Font.GetHeight(100)    ' Zeilenhöhe in 1/100 Zoll
         Dim breite As Integer = 0
         For Each spalte As ColumnHeader In m_ListView.Columns
             breite += spalte.Width
@@ -93,10 +99,10 @@ Public Class clsListviewPrint
         ' Überschrift und Spaltenköpfe
         Using kopf As New Font(m_Font.FontFamily, m_Font.Size * 1.5F, FontStyle.Bold)
             g.DrawString(m_FormName, kopf, Brushes.Black, links, y)
-            y += kopf.GetHeight(g) * 1.5F
+            y += kopf.GetHeight(100) * 1.5F
         End Using
         Using fett As New Font(m_Font, FontStyle.Bold)
-            DruckZeile(g, fett, links, y, m_ListView.Columns.Cast(Of ColumnHeader).Select(Function(c) c.Text).ToList)
+            DruckZeile(g, fett, links, y, hoehe, m_ListView.Columns.Cast(Of ColumnHeader).Select(Function(c) c.Text).ToList)
         End Using
         y += hoehe
         g.DrawLine(Pens.Black, links, y, links + breite, y)
@@ -104,7 +110,7 @@ Public Class clsListviewPrint
         ' Zeilen, solange die Seite reicht
         Do While m_Zeile < m_ListView.Items.Count AndAlso y + hoehe <= rand.Bottom
             Dim texte = m_ListView.Items(m_Zeile).SubItems.Cast(Of ListViewItem.ListViewSubItem).Select(Function(s) s.Text).ToList
-            DruckZeile(g, m_Font, links, y, texte)
+            DruckZeile(g, m_Font, links, y, hoehe, texte)
             y += hoehe
             m_Zeile += 1
         Loop
@@ -112,9 +118,9 @@ Public Class clsListviewPrint
     End Sub
 
     ' Texte einer Zeile in den Spaltenbreiten ausgeben
-    Private Sub DruckZeile(ByVal g As Graphics, ByVal f As Font, ByVal links As Single, ByVal y As Single, ByVal texte As IList(Of String))
+    Private Sub DruckZeile(ByVal g As Graphics, ByVal f As Font, ByVal links As Single, ByVal y As Single, ByVal hoehe As Single, ByVal texte As IList(Of String))
         For i As Integer = 0 To Math.Min(texte.Count, m_ListView.Columns.Count) - 1
-            g.DrawString(texte(i), f, Brushes.Black, New RectangleF(links, y, m_ListView.Columns(i).Width, f.GetHeight(g)))
+            g.DrawString(texte(i), f, Brushes.Black, New RectangleF(links, y, m_ListView.Columns(i).Width, hoehe))
             links += m_ListView.Columns(i).Width
         Next
     End Sub

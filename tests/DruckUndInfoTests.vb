@@ -3,28 +3,54 @@ Public Class DruckUndInfoTests
 
     Private Const Auftrag As String = "/tmp/polynom-drucker/auftrag.prn"
 
-    Private Shared Sub WerteDrucken(ByVal knopf As Func(Of frmPrintStart, Button))
+    ' Werteliste mit der Schrittweite berechnen und im Druckdialog den Knopf drücken; gibt die Zeilen "x f(x)" der Liste zurück
+    Private Shared Function WerteDrucken(ByVal knopf As Func(Of frmPrintStart, Button), ByVal schrittweite As Double) As List(Of String)
         System.IO.File.Delete(Auftrag)
         Using f As Form1 = WerteFormular()
+            f.nviSchrittweite.NumValue = schrittweite
+            f.btnWerteBerechnen.PerformClick()
             Using New Antwort(Sub(dlg) knopf(CType(dlg, frmPrintStart)).PerformClick())
                 f.btnPrint.PerformClick()
             End Using
+            Return f.lstWerte.Items.Cast(Of ListViewItem).Select(Function(z) z.Text & " " & z.SubItems(1).Text).ToList
         End Using
-    End Sub
+    End Function
+
+    ' Wartet, bis CUPS den Auftrag fertig geschrieben hat (höchstens 30 s); gibt seine Länge zurück
+    Private Shared Function AuftragLaenge() As Long
+        Dim bis As Date = Now.AddSeconds(30), laenge As Long = -1
+        Do Until Now > bis
+            Threading.Thread.Sleep(1000)
+            If Not System.IO.File.Exists(Auftrag) Then Continue Do
+            If New System.IO.FileInfo(Auftrag).Length = laenge AndAlso laenge > 0 Then Exit Do
+            laenge = New System.IO.FileInfo(Auftrag).Length
+        Loop
+        Return laenge
+    End Function
+
+    ' Zeilen des gedruckten Auftrags (Text aus ps2ascii, Wörter durch ein Leerzeichen getrennt)
+    Private Shared Function Gedruckt() As List(Of String)
+        AuftragLaenge()
+        Using p As Process = Process.Start(New ProcessStartInfo("ps2ascii", Auftrag) With {.UseShellExecute = False, .RedirectStandardOutput = True})
+            Dim text As String = p.StandardOutput.ReadToEnd
+            p.WaitForExit()
+            Return text.Split({vbLf}, StringSplitOptions.RemoveEmptyEntries).Select(Function(z) String.Join(" ", z.Split({" "c, vbTab, vbCr}, StringSplitOptions.RemoveEmptyEntries))).ToList
+        End Using
+    End Function
 
     <Fact>
-    Public Sub Werteliste_Drucken_SchreibtDenAuftrag()
-        WerteDrucken(Function(dlg) dlg.btnPrint)
-        Dim bis As Date = Now.AddSeconds(30)
-        Do Until System.IO.File.Exists(Auftrag) AndAlso New System.IO.FileInfo(Auftrag).Length > 0 OrElse Now > bis
-            Threading.Thread.Sleep(200)
-        Loop
-        Assert.True(New System.IO.FileInfo(Auftrag).Length > 0)
+    Public Sub Werteliste_Drucken_DrucktÜberschriftSpaltenköpfeUndJedeZeile()
+        ' Schrittweite 0.01: 501 Zeilen, acht Seiten
+        Dim zeilen As List(Of String) = WerteDrucken(Function(dlg) dlg.btnPrint, 0.01)
+        Dim druck As List(Of String) = Gedruckt()
+        Assert.True(druck.LongCount(Function(z) z = "Wertetabelle") > 1, "mehr als eine Seite mit Überschrift")
+        Assert.Equal(druck.LongCount(Function(z) z = "Wertetabelle"), druck.LongCount(Function(z) z = "x-Werte f(x)-Werte"))
+        Assert.Equal(zeilen, druck.Where(Function(z) z <> "Wertetabelle" AndAlso z <> "x-Werte f(x)-Werte"))
     End Sub
 
     <Fact>
     Public Sub Werteliste_Abbruch_DrucktNichts()
-        WerteDrucken(Function(dlg) dlg.btnCancel)
+        WerteDrucken(Function(dlg) dlg.btnCancel, 0.5)
         Threading.Thread.Sleep(3000)
         Assert.False(System.IO.File.Exists(Auftrag))
     End Sub
