@@ -1,4 +1,4 @@
-' Werteliste drucken (über den Stand-in-Drucker aus stubs/cups-drucker.sh) und Informationsfenster
+' Werteliste und Formular drucken (über den Stand-in-Drucker aus stubs/cups-drucker.sh), Informationsfenster, Beenden
 Public Class DruckUndInfoTests
 
     Private Const Auftrag As String = "/tmp/polynom-drucker/auftrag.prn"
@@ -53,6 +53,32 @@ Public Class DruckUndInfoTests
         WerteDrucken(Function(dlg) dlg.btnCancel, 0.5)
         Threading.Thread.Sleep(3000)
         Assert.False(System.IO.File.Exists(Auftrag))
+    End Sub
+
+    <Fact>
+    Public Sub FormularDrucken_ZeigtDieVorschauUndDruckt()
+        System.IO.File.Delete(Auftrag)
+        Using f As Form1 = NeuesFormular()
+            Dim vorschau As PrintPreviewDialog = Nothing
+            Using New Antwort(Sub(dlg)
+                                  vorschau = CType(dlg, PrintPreviewDialog)
+                                  dlg.DialogResult = DialogResult.Cancel
+                              End Sub)
+                f.ToolStripButton4.PerformClick()
+            End Using
+            Assert.NotNull(vorschau)
+            Assert.Same(f.PrintDocument1, vorschau.Document)
+            f.PrintDocument1.Print()
+        End Using
+        Assert.True(AuftragLaenge() > 0)
+    End Sub
+
+    <Fact>
+    Public Sub ProgrammBeenden_SchließtDasFenster()
+        Using f As Form1 = NeuesFormular()
+            f.ToolStripButton1.PerformClick()
+            Assert.True(f.IsDisposed)
+        End Using
     End Sub
 
     <Fact>
