@@ -68,6 +68,8 @@ Public Class DruckUndInfoTests
             End Using
             Assert.NotNull(vorschau)
             Assert.Same(f.PrintDocument1, vorschau.Document)
+            ' Monos Vorschau lässt ihren eigenen PrintController am Dokument, sobald sie die Seite gezeichnet hat
+            f.PrintDocument1.PrintController = New Printing.StandardPrintController
             f.PrintDocument1.Print()
         End Using
         Assert.True(AuftragLaenge() > 0)
