@@ -303,7 +303,8 @@ Public Class Form1
     End Sub
 
 
-    Private Sub initBerechnung()
+    ' Gibt False zurück, wenn die Berechnung wegen einer Eingabe abgebrochen wurde.
+    Private Function initBerechnung() As Boolean
         Dim rowNum As Integer
         Dim zeile As DataRow
 
@@ -323,6 +324,13 @@ Public Class Form1
 
         ' Datengridview einlesen und die Werte in die Arrays übernehmen
         For Each zeile In tbl.Rows
+            ' Eine leere x- oder y-Zelle ist kein Wertepaar
+            If IsDBNull(zeile.Item("x")) OrElse IsDBNull(zeile.Item("y")) Then
+                MessageBox.Show("Wertepaar " & rowNum.ToString & " ist unvollständig," & vbCrLf & _
+                    "bitte die Eingaben korrigieren!", _
+                    "Eingabefehler", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Return False
+            End If
             Xv(rowNum) = CDbl(zeile.Item("x"))
             Yv(rowNum) = CDbl(zeile.Item("y"))
             rowNum += 1
@@ -335,7 +343,7 @@ Public Class Form1
         If paar <= 1 Then
             MessageBox.Show("Zuerst Wertepaare eingeben!", _
                 "Eingabefehler", MessageBoxButtons.OK, MessageBoxIcon.Error)
-            Exit Sub
+            Return False
         End If
 
         Dim Pgrad As Integer = Convert.ToInt32(NumericUpDown1.Value)
@@ -347,12 +355,13 @@ Public Class Form1
                 "Anzahl der Wertepaare zu hoch," & vbCrLf & _
                 "bitte die Eingaben korrigieren!", _
                 "Eingabefehler", MessageBoxButtons.OK, MessageBoxIcon.Error)
-            Exit Sub
+            Return False
         End If
 
         ' Starte die Berechnung
         Berechnung(paar, Pgrad, Xv, Yv)
-    End Sub
+        Return True
+    End Function
 
     ' Eingaben löschen
     Private Sub NumericUpDown1_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDown1.ValueChanged
@@ -424,7 +433,7 @@ Public Class Form1
             Case 1 ' Grafik
 
                 If paar > 1 Then
-                    initBerechnung()      ' Berechnung starten
+                    If Not initBerechnung() Then Exit Sub      ' Berechnung starten
                     CreateGraph(ZG1)      ' Grafik starten                   
                 Else
                     ' Setting SelectedIndex back to 0 raises this event again, which runs case 0
@@ -435,7 +444,7 @@ Public Class Form1
             Case 2 ' Werte
 
                 If paar > 1 Then
-                    initBerechnung()      ' Berechnung starten
+                    If Not initBerechnung() Then Exit Sub      ' Berechnung starten
                     ' CreateGraph must run before Werte, because it sets nviVon and nviMax to the
                     ' plotted x range that Werte uses as its bounds.
                     CreateGraph(ZG1)
@@ -504,7 +513,9 @@ Public Class Form1
         '
         ' f(x) = a(0) + a(1) x^1 + a(2) x^2 + ... + a(n) x^n
         '
-        For x As Integer = CInt(myPane.XAxis.Scale.Min) To CInt(myPane.XAxis.Scale.Max)
+        ' 100 gleiche Schritte über den ganzen Achsenbereich, auch wenn er nur wenige Einheiten umfasst
+        For i As Integer = 0 To 100
+            Dim x As Double = myPane.XAxis.Scale.Min + i * (myPane.XAxis.Scale.Max - myPane.XAxis.Scale.Min) / 100
             Dim y As Double = 0
             Dim z As Integer = 0
 
@@ -546,6 +557,7 @@ Public Class Form1
         Dim s As Size = Me.Size
         ' The bitmap takes the full window size, while BitBlt copies only the client rectangle,
         ' starting at the top left.
+        If memoryImage IsNot Nothing Then memoryImage.Dispose()
         memoryImage = New Bitmap(s.Width, s.Height, myGraphics)
         Dim memoryGraphics As Graphics = Graphics.FromImage(memoryImage)
         Dim dc1 As IntPtr = myGraphics.GetHdc
@@ -554,6 +566,8 @@ Public Class Form1
         ' Both device contexts must be released before their Graphics objects are used again.
         myGraphics.ReleaseHdc(dc1)
         memoryGraphics.ReleaseHdc(dc2)
+        memoryGraphics.Dispose()
+        myGraphics.Dispose()
 
     End Sub
 

@@ -56,6 +56,22 @@ Public Class EingabeTests
     End Sub
 
     <Fact>
+    Public Sub Berechnen_LeereZelle_MeldetUndLässtErgebnisLeer()
+        Using f As Form1 = NeuesFormular(1, 2, 2, 5, 4, 17)
+            ' dritte Zeile: x = 3, y leer
+            Dim tbl As DataTable = CType(f.DataGridView1.DataSource, DataSet).Tables("Wertepaar")
+            tbl.Rows.InsertAt(tbl.NewRow, 2)
+            tbl.Rows(2)("x") = 3
+            Using antwort As New Antwort(Knopf(DialogResult.OK))
+                f.btnBerechnen.PerformClick()
+                Assert.Equal("Eingabefehler", antwort.Titel)
+                Assert.Contains(antwort.Texte, Function(t) t IsNot Nothing AndAlso t.StartsWith("Wertepaar 3 ist unvollständig"))
+            End Using
+            Assert.Equal("", f.RichTextBox1.Text)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub Löschen_LeertTabelleUndErgebnis()
         Using f As Form1 = NeuesFormular(1, 2, 2, 5, 3, 10, 4, 17)
             f.btnBerechnen.PerformClick()

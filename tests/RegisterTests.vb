@@ -5,22 +5,25 @@ Public Class RegisterTests
 
     <Fact>
     Public Sub Grafik_ZeigtGenauDieWertepaareUndDieNäherungskurve()
-        Using f As Form1 = NeuesFormular(5, 26, 6, 37, 7, 50, 8, 65)
-            f.btnBerechnen.PerformClick()
-            f.TabControl1.SelectedIndex = 1
-            Dim punkte As CurveItem = f.ZG1.GraphPane.CurveList("Wertepaare (x,y)")
-            Assert.Equal({"5;26", "6;37", "7;50", "8;65"}, Enumerable.Range(0, punkte.NPts).Select(Function(i) punkte.Points(i).X & ";" & punkte.Points(i).Y))
+        ' y = x^2 + 1 über einige Einheiten und über weniger als eine Einheit
+        For Each paare As Double() In {New Double() {5, 26, 6, 37, 7, 50, 8, 65}, New Double() {2.2, 5.84, 2.4, 6.76, 2.6, 7.76, 2.8, 8.84}}
+            Using f As Form1 = NeuesFormular(paare)
+                f.btnBerechnen.PerformClick()
+                f.TabControl1.SelectedIndex = 1
+                Dim punkte As CurveItem = f.ZG1.GraphPane.CurveList("Wertepaare (x,y)")
+                Assert.Equal(Enumerable.Range(0, 4).Select(Function(i) paare(2 * i) & ";" & paare(2 * i + 1)), Enumerable.Range(0, punkte.NPts).Select(Function(i) punkte.Points(i).X & ";" & punkte.Points(i).Y))
 
-            ' Die Näherungskurve liegt an den ganzen x des Achsenbereichs, der auch in Von und Bis steht
-            Dim kurve As CurveItem = f.ZG1.GraphPane.CurveList("Näherungskurve")
-            Assert.True(f.nviVon.NumValue > 0)
-            Assert.Equal(CInt(f.nviVon.NumValue), kurve.Points(0).X)
-            Assert.Equal(CInt(f.nviMax.NumValue), kurve.Points(kurve.NPts - 1).X)
-            Assert.Equal(kurve.Points(kurve.NPts - 1).X - kurve.Points(0).X + 1, kurve.NPts)
-            For i As Integer = 0 To kurve.NPts - 1
-                Assert.Equal(kurve.Points(i).X ^ 2 + 1, kurve.Points(i).Y, 6)
-            Next
-        End Using
+                ' Die Näherungskurve läuft in kleinen Schritten über den ganzen Achsenbereich, der auch in Von und Bis steht
+                Dim kurve As CurveItem = f.ZG1.GraphPane.CurveList("Näherungskurve")
+                Assert.True(f.nviVon.NumValue > 0)
+                Assert.Equal(f.nviVon.NumValue, kurve.Points(0).X, 9)
+                Assert.Equal(f.nviMax.NumValue, kurve.Points(kurve.NPts - 1).X, 9)
+                For i As Integer = 0 To kurve.NPts - 1
+                    If i > 0 Then Assert.InRange(kurve.Points(i).X - kurve.Points(i - 1).X, 0.0, (f.nviMax.NumValue - f.nviVon.NumValue) / 50)
+                    Assert.Equal(kurve.Points(i).X ^ 2 + 1, kurve.Points(i).Y, 6)
+                Next
+            End Using
+        Next
     End Sub
 
     <Fact>
