@@ -1,6 +1,16 @@
 ' Eingabe: Berechnen, Fehlermeldungen, Löschen, Speichern und Öffnen
 Public Class EingabeTests
 
+    ' Berechnen meldet einen Eingabefehler, dessen Text passt, und lässt das Ergebnis leer
+    Private Shared Sub BerechnenMeldet(ByVal f As Form1, ByVal passt As Func(Of String, Boolean))
+        Using antwort As New Antwort(Knopf(DialogResult.OK))
+            f.btnBerechnen.PerformClick()
+            Assert.Equal("Eingabefehler", antwort.Titel)
+            Assert.Contains(antwort.Texte, Function(t) t IsNot Nothing AndAlso passt(t))
+        End Using
+        Assert.Equal("", f.RichTextBox1.Text)
+    End Sub
+
     <Fact>
     Public Sub Berechnen_FindetDieParabel()
         Using f As Form1 = NeuesFormular(1, 2, 2, 5, 3, 10, 4, 17)
@@ -33,12 +43,7 @@ Public Class EingabeTests
     <Fact>
     Public Sub Berechnen_ZuWenigeWertepaare_MeldetUndLässtErgebnisLeer()
         Using f As Form1 = NeuesFormular(1, 2)
-            Using antwort As New Antwort(Knopf(DialogResult.OK))
-                f.btnBerechnen.PerformClick()
-                Assert.Equal("Eingabefehler", antwort.Titel)
-                Assert.Contains("Zuerst Wertepaare eingeben!", antwort.Texte)
-            End Using
-            Assert.Equal("", f.RichTextBox1.Text)
+            BerechnenMeldet(f, Function(t) t = "Zuerst Wertepaare eingeben!")
         End Using
     End Sub
 
@@ -46,12 +51,7 @@ Public Class EingabeTests
     Public Sub Berechnen_GradZuHoch_MeldetUndLässtErgebnisLeer()
         Using f As Form1 = NeuesFormular(1, 2, 2, 5, 3, 10)
             f.NumericUpDown1.Value = 3
-            Using antwort As New Antwort(Knopf(DialogResult.OK))
-                f.btnBerechnen.PerformClick()
-                Assert.Equal("Eingabefehler", antwort.Titel)
-                Assert.Contains(antwort.Texte, Function(t) t IsNot Nothing AndAlso t.Contains("ist für die"))
-            End Using
-            Assert.Equal("", f.RichTextBox1.Text)
+            BerechnenMeldet(f, Function(t) t.Contains("ist für die"))
         End Using
     End Sub
 
@@ -62,12 +62,7 @@ Public Class EingabeTests
             Dim tbl As DataTable = CType(f.DataGridView1.DataSource, DataSet).Tables("Wertepaar")
             tbl.Rows.InsertAt(tbl.NewRow, 2)
             tbl.Rows(2)("x") = 3
-            Using antwort As New Antwort(Knopf(DialogResult.OK))
-                f.btnBerechnen.PerformClick()
-                Assert.Equal("Eingabefehler", antwort.Titel)
-                Assert.Contains(antwort.Texte, Function(t) t IsNot Nothing AndAlso t.StartsWith("Wertepaar 3 ist unvollständig"))
-            End Using
-            Assert.Equal("", f.RichTextBox1.Text)
+            BerechnenMeldet(f, Function(t) t.StartsWith("Wertepaar 3 ist unvollständig"))
         End Using
     End Sub
 
