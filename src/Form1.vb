@@ -35,8 +35,8 @@ Public Class Form1
     End Sub
 
     Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim ViewSelected As Integer = 60
-        API.SendMessageRef(RichTextBox1.Handle, 203, 1, ViewSelected)
+        Dim Tabstopp As Integer = 60
+        API.SendMessageRef(RichTextBox1.Handle, 203, 1, Tabstopp)
     End Sub
 
     Private Sub SaveDialog()
