@@ -515,7 +515,7 @@ Public Class Form1
         '
         ' 100 gleiche Schritte über den ganzen Achsenbereich, auch wenn er nur wenige Einheiten umfasst
         For i As Integer = 0 To 100
-            Dim x As Double = myPane.XAxis.Scale.Min + i * (myPane.XAxis.Scale.Max - myPane.XAxis.Scale.Min) / 100
+            Dim x As Double = xAchseMin + i * (xAchseMax - xAchseMin) / 100
             Dim y As Double = 0
             Dim z As Integer = 0
 
