@@ -42,11 +42,16 @@ Friend Module Hilfen
     Friend Function NeuesFormular(ByVal ParamArray paare As Double()) As Form1
         Dim f As New Form1
         f.Show()
-        Dim tbl As DataTable = CType(f.DataGridView1.DataSource, DataSet).Tables("Wertepaar")
+        Dim tbl As DataTable = Wertepaare(f)
         For i As Integer = 0 To paare.Length - 2 Step 2
             tbl.Rows.Add(paare(i), paare(i + 1))
         Next
         Return f
+    End Function
+
+    ' Die an das DataGridView gebundene Tabelle "Wertepaar"
+    Friend Function Wertepaare(ByVal f As Form1) As DataTable
+        Return CType(f.DataGridView1.DataSource, DataSet).Tables("Wertepaar")
     End Function
 
     ' Form1 mit den Wertepaaren der Parabel y = x^2 + 1, berechnet und auf der Registerseite Werte

@@ -59,7 +59,7 @@ Public Class EingabeTests
     Public Sub Berechnen_LeereZelle_MeldetUndLässtErgebnisLeer()
         Using f As Form1 = NeuesFormular(1, 2, 2, 5, 4, 17)
             ' dritte Zeile: x = 3, y leer
-            Dim tbl As DataTable = CType(f.DataGridView1.DataSource, DataSet).Tables("Wertepaar")
+            Dim tbl As DataTable = Wertepaare(f)
             tbl.Rows.InsertAt(tbl.NewRow, 2)
             tbl.Rows(2)("x") = 3
             BerechnenMeldet(f, Function(t) t.StartsWith("Wertepaar 3 ist unvollständig"))
@@ -71,7 +71,7 @@ Public Class EingabeTests
         Using f As Form1 = NeuesFormular(1, 2, 2, 5, 3, 10, 4, 17)
             f.btnBerechnen.PerformClick()
             f.btnClear.PerformClick()
-            Assert.Equal(0, CType(f.DataGridView1.DataSource, DataSet).Tables("Wertepaar").Rows.Count)
+            Assert.Equal(0, Wertepaare(f).Rows.Count)
             Assert.Equal("", f.RichTextBox1.Text)
         End Using
     End Sub
@@ -88,7 +88,7 @@ Public Class EingabeTests
             Using New Antwort(Datei(pfad))
                 f.ToolStripButton2.PerformClick()
             End Using
-            Dim zeilen = CType(f.DataGridView1.DataSource, DataSet).Tables("Wertepaar").Rows.Cast(Of DataRow).Select(Function(r) CDbl(r("x")) & ";" & CDbl(r("y")))
+            Dim zeilen = Wertepaare(f).Rows.Cast(Of DataRow).Select(Function(r) CDbl(r("x")) & ";" & CDbl(r("y")))
             Assert.Equal({"1;2", 2.5 & ";5", "-3;10"}, zeilen)
         End Using
     End Sub
